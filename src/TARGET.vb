@@ -144,6 +144,8 @@ Public Class TARGET
 
         'Set the abilty to paint all over our form
         PANGFX = AeroPanel.CreateGraphics()
+        DWMFrame = New SolidBrush(Color.Black)
+        IsVistaSystem = IsVistaSys()
 
         'Check to see if first run
         Dim FirstRunVal As Boolean
