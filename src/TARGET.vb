@@ -220,16 +220,7 @@ Public Class TARGET
         ElseIf My.Computer.FileSystem.FileExists(InputtedCMDIMGPTH) Then
 
             'Check extension as available
-            Dim AvailableExtension As Boolean = False
-
-            ' Matching is on the lowercased end of the whole path, without the dot. For example,
-            ' "Photo.JPG" becomes "photo.jpg" and matches "jpg".
-            If LCase(InputtedCMDIMGPTH).EndsWith("jpeg") Then AvailableExtension = True
-            If LCase(InputtedCMDIMGPTH).EndsWith("jpg") Then AvailableExtension = True
-            If LCase(InputtedCMDIMGPTH).EndsWith("bmp") Then AvailableExtension = True
-            If LCase(InputtedCMDIMGPTH).EndsWith("png") Then AvailableExtension = True
-            If LCase(InputtedCMDIMGPTH).EndsWith("gif") Then AvailableExtension = True
-            If LCase(InputtedCMDIMGPTH).EndsWith("tif") Then AvailableExtension = True
+            Dim AvailableExtension As Boolean = IsAvailableExtension(InputtedCMDIMGPTH)
 
             'Available extension exists
             If AvailableExtension = True Then
@@ -249,6 +240,25 @@ Public Class TARGET
         'If we get to this point then we can continue. No picture can be generated so we keep going.
 
         Return True
+
+    End Function
+    ''' <summary>
+    ''' True for the picture files that Folder.jpg is made from.
+    ''' </summary>
+    Public Shared Function IsAvailableExtension(InputtedCMDIMGPTH As String) As Boolean
+
+        Dim AvailableExtension As Boolean = False
+
+        ' Matching is on the lowercased end of the whole path, without the dot. For example,
+        ' "Photo.JPG" becomes "photo.jpg" and matches "jpg".
+        If LCase(InputtedCMDIMGPTH).EndsWith("jpeg") Then AvailableExtension = True
+        If LCase(InputtedCMDIMGPTH).EndsWith("jpg") Then AvailableExtension = True
+        If LCase(InputtedCMDIMGPTH).EndsWith("bmp") Then AvailableExtension = True
+        If LCase(InputtedCMDIMGPTH).EndsWith("png") Then AvailableExtension = True
+        If LCase(InputtedCMDIMGPTH).EndsWith("gif") Then AvailableExtension = True
+        If LCase(InputtedCMDIMGPTH).EndsWith("tif") Then AvailableExtension = True
+
+        Return AvailableExtension
 
     End Function
     Private Sub TARGET_DragEnter(sender As Object, e As Windows.Forms.DragEventArgs) Handles MyBase.DragEnter
