@@ -328,12 +328,13 @@ Public Class TARGET
 
         'Enable keep on top feature
         If KeepOnTopToolStripMenuItem.Checked = True Then
-            ' TopMost is also bound to the Target_Topmost setting, so toggling here updates that
-            ' setting.
             TopMost = True
         Else
             TopMost = False
         End If
+
+        ' Form has no TopMostChanged event, so its binding never writes the setting back.
+        My.Settings.Target_Topmost = TopMost
 
     End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
