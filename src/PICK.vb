@@ -5,18 +5,20 @@ Public Class PICK
     ''' modally. Returns False, showing nothing, when the folder holds no picture.
     ''' </summary>
     Public Function ProcessFolder(ByVal InputtedFolder As String) As Boolean
+        Dim HasPicture As Boolean = False
         Dim files As String() = IO.Directory.GetFiles(InputtedFolder)
-        Array.Sort(files, StringComparer.Ordinal)
+        Array.Sort(files)
 
         For Each file As String In files
             If TARGET.IsAvailableExtension(file) Then
                 Dim tile As New IMG_HLDR
                 tile.LoadImagePreview(file)
                 FlowLayoutPanel1.Controls.Add(tile)
+                HasPicture = True
             End If
         Next
 
-        If FlowLayoutPanel1.Controls.Count = 0 Then Return False
+        If HasPicture = False Then Return False
 
         ' Modal, as ProcessCommandLineImageBeta ends a process started with a path once this returns.
         ShowDialog()
