@@ -2,7 +2,8 @@ Public Class SETTINGS
 
     Private Sub SETTINGS_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        ' resize_mode is kept by hand: Mono's ComboBox tells a binding of no change of selection.
+        ' resize_mode is kept by hand, not bound: under Mono a ComboBox's binding never hears of a
+        ' new selection.
         ComboBox1.SelectedItem = My.Settings.resize_mode
 
     End Sub
