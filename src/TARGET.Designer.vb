@@ -64,7 +64,7 @@ Partial Class TARGET
         '
         Me.KeepOnTopToolStripMenuItem.Checked = My.MySettings.Default.Target_Topmost
         Me.KeepOnTopToolStripMenuItem.CheckOnClick = True
-        Me.KeepOnTopToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.KeepOnTopToolStripMenuItem.CheckState = If(My.MySettings.Default.Target_Topmost, System.Windows.Forms.CheckState.Checked, System.Windows.Forms.CheckState.Unchecked)
         Me.KeepOnTopToolStripMenuItem.Name = "KeepOnTopToolStripMenuItem"
         Me.KeepOnTopToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
         Me.KeepOnTopToolStripMenuItem.Text = "Keep On Top"

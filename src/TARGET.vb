@@ -78,6 +78,7 @@ Public Class TARGET
             ' lets closing go on.
             If System.Deployment.Application.ApplicationDeployment.CurrentDeployment.IsFirstRun Then
                 My.Settings.auto_update = True
+                My.Settings.Save()
             End If
         Catch ex As System.Exception
         End Try
