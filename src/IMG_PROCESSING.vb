@@ -1,7 +1,7 @@
 Module IMG_PROCESSING
     ''' <summary>
-    ''' Writes Folder.jpg into the picture's folder. Returns False when a cover already exists and
-    ''' replace_large is off.
+    ''' Writes Folder.jpg into the picture's folder. Returns False when a cover already exists, unless
+    ''' replace_large is on and the cover is at least large_picture_filesize KB.
     ''' </summary>
     Public Function Create_Folder_JPG(ByVal InputtedFilePath As String) As Boolean
         TARGET.Label1.Text = "Creating Folder.jpg!"
@@ -35,7 +35,7 @@ Module IMG_PROCESSING
                     canmake = True
 
                 Else
-                    canmake = True
+                    canmake = False
                 End If
             Else
                 canmake = False
@@ -48,34 +48,37 @@ Module IMG_PROCESSING
 
             Dim InImg As Image
             InImg = Image.FromFile(InputtedFilePath, False)
+            Try
 
 
-            ' The longer side becomes max_imagesize and the other side keeps the aspect ratio.
-            ' With 256, 1024 x 768 gives 256 x 192. Square pictures take the Else branch.
-            If InImg.Width > InImg.Height Then
-                ResizeSFACTOR.Width = max_imagesize
-                ResizeSFACTOR.Height = CInt(InImg.Height / (InImg.Width / max_imagesize))
-            Else
-                ResizeSFACTOR.Height = max_imagesize
-                ResizeSFACTOR.Width = CInt(InImg.Width / (InImg.Height / max_imagesize))
-            End If
+                ' The longer side becomes max_imagesize and the other side keeps the aspect ratio.
+                ' With 256, 1024 x 768 gives 256 x 192. Square pictures take the Else branch.
+                If InImg.Width > InImg.Height Then
+                    ResizeSFACTOR.Width = max_imagesize
+                    ResizeSFACTOR.Height = CInt(InImg.Height / (InImg.Width / max_imagesize))
+                Else
+                    ResizeSFACTOR.Height = max_imagesize
+                    ResizeSFACTOR.Width = CInt(InImg.Width / (InImg.Height / max_imagesize))
+                End If
 
-            Dim resizedBitmap As New Bitmap(ResizeSFACTOR.Width, ResizeSFACTOR.Height)
-            Using g As Graphics = Graphics.FromImage(resizedBitmap)
-                g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
-                g.InterpolationMode = resizeModeD
-                g.DrawImage(InImg, 0, 0, resizedBitmap.Width, resizedBitmap.Height)
-            End Using
+                Dim resizedBitmap As New Bitmap(ResizeSFACTOR.Width, ResizeSFACTOR.Height)
+                Using g As Graphics = Graphics.FromImage(resizedBitmap)
+                    g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
+                    g.InterpolationMode = resizeModeD
+                    g.DrawImage(InImg, 0, 0, resizedBitmap.Width, resizedBitmap.Height)
+                End Using
 
 
-            ' resizedBitmap is disposed inside BMP_To_JPEG, so only new_BMP is valid from here.
-            Dim new_BMP As Image = BMP_To_JPEG(resizedBitmap)
+                ' resizedBitmap is disposed inside BMP_To_JPEG, so only new_BMP is valid from here.
+                Dim new_BMP As Image = BMP_To_JPEG(resizedBitmap)
 
-            Export_JPG.SaveJpeg(new_cover, new_BMP, Convert.ToInt64(My.Settings.Thumbnail_Quality), False)
-            TARGET.Label1.Text = "Created!"
+                Export_JPG.SaveJpeg(new_cover, new_BMP, Convert.ToInt64(My.Settings.Thumbnail_Quality), False)
+                TARGET.Label1.Text = "Created!"
 
-            new_BMP.Dispose()
-            InImg.Dispose()
+                new_BMP.Dispose()
+            Finally
+                InImg.Dispose()
+            End Try
 
             GC.Collect()
         Else

@@ -86,12 +86,15 @@ Public Class FormTests
         Assert.Equal("Created!", ProgramForms.TARGET.Label1.Text)
         Assert.Equal(New Size(256, 192), PictureSize(cover))
 
-        ' replace_large off: the cover there is kept.
-        ProgramSettings.replace_large = False
+        ' The cover there is kept: replace_large on but the cover under large_picture_filesize KB,
+        ' then replace_large off.
         Dim made As Byte() = File.ReadAllBytes(cover)
-        Assert.False(IMG_PROCESSING.Create_Folder_JPG(picture))
-        Assert.Equal("Allready exists!", ProgramForms.TARGET.Label1.Text)
-        Assert.Equal(made, File.ReadAllBytes(cover))
+        For Each replace As Boolean In {True, False}
+            ProgramSettings.replace_large = replace
+            Assert.False(IMG_PROCESSING.Create_Folder_JPG(picture))
+            Assert.Equal("Allready exists!", ProgramForms.TARGET.Label1.Text)
+            Assert.Equal(made, File.ReadAllBytes(cover))
+        Next
 
         ' replace_large on: a cover of large_picture_filesize KB is renamed and a new one is made.
         ProgramSettings.replace_large = True
