@@ -31,10 +31,10 @@ Module Export_JPG
         Return AllGood
     End Function
 
-    Public Function BMP_To_JPEG(ByVal InputtedBMB As Bitmap) As Image
-        Dim clonedImage As Image = CType(InputtedBMB.Clone, Image)
+    Public Function BMP_To_JPEG(ByVal InputtedBMP As Bitmap) As Image
+        Dim clonedImage As Image = CType(InputtedBMP.Clone, Image)
         ' The caller's bitmap is disposed here, so only the returned clone may be used afterwards.
-        InputtedBMB.Dispose()
+        InputtedBMP.Dispose()
 
 
         Return clonedImage

@@ -3,8 +3,8 @@ Public Class IMG_HLDR
     Private ImgPth As String = ""
     Private ImgSize As String = ""
     Private ImgFileSize As String = ""
-    Private InImgg As Image
-    Private ThumnailImg As Image
+    Private InImg As Image
+    Private ThumbnailImg As Image
     ''' <summary>
     ''' Shows a thumbnail at a tenth of the picture's size (4000 x 3000 gives 400 x 300), with its
     ''' dimensions and size. The path is kept for the click handlers.
@@ -12,16 +12,16 @@ Public Class IMG_HLDR
     Public Function LoadImagePreview(ByVal InputtedPath As String) As Boolean
         Dim result As Boolean = True
         ImgPth = InputtedPath
-        InImgg = Image.FromFile(InputtedPath, False)
-        ThumnailImg = InImgg.GetThumbnailImage(CInt(InImgg.Width * 0.1), CInt(InImgg.Height * 0.1), Nothing, Nothing)
-        Me.PictureBox1.BackgroundImage = ThumnailImg
+        InImg = Image.FromFile(InputtedPath, False)
+        ThumbnailImg = InImg.GetThumbnailImage(CInt(InImg.Width * 0.1), CInt(InImg.Height * 0.1), Nothing, Nothing)
+        Me.PictureBox1.BackgroundImage = ThumbnailImg
 
 
-        Me.Label1.Text = InImgg.Width & " x " & InImgg.Height
+        Me.Label1.Text = InImg.Width & " x " & InImg.Height
 
         ' The thumbnail is a separate image, so the full picture can be released while the tile
         ' still shows it.
-        InImgg.Dispose()
+        InImg.Dispose()
 
         ' Double division with no rounding, so 1536 bytes shows as "1.5KB".
         Me.Label2.Text = (My.Computer.FileSystem.GetFileInfo(InputtedPath).Length / 1024) & "KB"

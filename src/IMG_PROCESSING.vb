@@ -10,10 +10,10 @@ Module IMG_PROCESSING
         Dim new_cover As String
 
 
-        Dim exist_folderjpg_replacowity As Boolean = My.Settings.replace_large
+        Dim replace_large_cover As Boolean = My.Settings.replace_large
         Dim max_imagesize As Integer = Convert.ToInt32(My.Settings.Maximum_Image_Size)
-        Dim ResizeSFACTOR As Size
-        Dim resizeModeD As Drawing2D.InterpolationMode = My.Settings.resize_mode
+        Dim resizedSize As Size
+        Dim resizeMode As Drawing2D.InterpolationMode = My.Settings.resize_mode
 
 
         ' The setting is in kilobytes, so the default 200 gives 204800 bytes.
@@ -22,7 +22,7 @@ Module IMG_PROCESSING
         My.Application.DoEvents()
 
         If My.Computer.FileSystem.FileExists(new_cover) = True Then
-            If exist_folderjpg_replacowity = True Then
+            If replace_large_cover = True Then
 
 
                 If My.Computer.FileSystem.GetFileInfo(new_cover).Length >= max_filesize Then
@@ -54,17 +54,17 @@ Module IMG_PROCESSING
                 ' The longer side becomes max_imagesize and the other side keeps the aspect ratio.
                 ' With 256, 1024 x 768 gives 256 x 192. Square pictures take the Else branch.
                 If InImg.Width > InImg.Height Then
-                    ResizeSFACTOR.Width = max_imagesize
-                    ResizeSFACTOR.Height = CInt(InImg.Height / (InImg.Width / max_imagesize))
+                    resizedSize.Width = max_imagesize
+                    resizedSize.Height = CInt(InImg.Height / (InImg.Width / max_imagesize))
                 Else
-                    ResizeSFACTOR.Height = max_imagesize
-                    ResizeSFACTOR.Width = CInt(InImg.Width / (InImg.Height / max_imagesize))
+                    resizedSize.Height = max_imagesize
+                    resizedSize.Width = CInt(InImg.Width / (InImg.Height / max_imagesize))
                 End If
 
-                Dim resizedBitmap As New Bitmap(ResizeSFACTOR.Width, ResizeSFACTOR.Height)
+                Dim resizedBitmap As New Bitmap(resizedSize.Width, resizedSize.Height)
                 Using g As Graphics = Graphics.FromImage(resizedBitmap)
                     g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
-                    g.InterpolationMode = resizeModeD
+                    g.InterpolationMode = resizeMode
                     g.DrawImage(InImg, 0, 0, resizedBitmap.Width, resizedBitmap.Height)
                 End Using
 

@@ -20,7 +20,7 @@ Public Class PICK
 
         If HasPicture = False Then Return False
 
-        ' Modal, as ProcessCommandLineImageBeta ends a process started with a path once this returns.
+        ' Modal, as ProcessCommandLineImage ends a process started with a path once this returns.
         ShowDialog()
         Return True
     End Function

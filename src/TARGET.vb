@@ -169,7 +169,7 @@ Public Class TARGET
             My.Application.DoEvents()
 
             'Process image
-            ProcessCommandLineImageBeta(My.Application.CommandLineArgs.Item(0))
+            ProcessCommandLineImage(My.Application.CommandLineArgs.Item(0))
 
         End If
 
@@ -183,7 +183,7 @@ Public Class TARGET
         ' Drops that are not files give Nothing. Drops of several items are ignored; only a single
         ' file or folder is processed.
         If filePaths IsNot Nothing AndAlso filePaths.Length = 1 Then
-            ProcessCommandLineImageBeta(filePaths(0))
+            ProcessCommandLineImage(filePaths(0))
 
         End If
 
@@ -193,7 +193,7 @@ Public Class TARGET
     ''' after the first path is handled, even when the path came from a later drag and drop. With no
     ''' arguments it always returns True.
     ''' </summary>
-    Public Function ProcessCommandLineImageBeta(InputtedCMDIMGPTH As String) As Boolean
+    Public Function ProcessCommandLineImage(InputtedCMDIMGPTH As String) As Boolean
 
         'Dragged a folder
         If My.Computer.FileSystem.DirectoryExists(InputtedCMDIMGPTH) Then
