@@ -10,7 +10,6 @@ Public Class IMG_HLDR
     ''' dimensions and size. The path is kept for the click handlers.
     ''' </summary>
     Public Function LoadImagePreview(ByVal InputtedPath As String) As Boolean
-        Dim result As Boolean = True
         ImgPth = InputtedPath
         InImg = Image.FromFile(InputtedPath, False)
         ThumbnailImg = InImg.GetThumbnailImage(CInt(InImg.Width * 0.1), CInt(InImg.Height * 0.1), Nothing, Nothing)
@@ -26,7 +25,7 @@ Public Class IMG_HLDR
         ' Double division with no rounding, so 1536 bytes shows as "1.5KB".
         Me.Label2.Text = (My.Computer.FileSystem.GetFileInfo(InputtedPath).Length / 1024) & "KB"
 
-        Return result
+        Return True
     End Function
 
     ''' <summary>

@@ -122,7 +122,6 @@ Public Class TARGET
             'Then assign some regular colors
             PictureBox1.BackColor = SystemColors.Control
             AeroPanel.BackColor = SystemColors.Control
-            AeroPanel.BackColor = SystemColors.Control
 
         End If
 
@@ -147,11 +146,6 @@ Public Class TARGET
         PANGFX = AeroPanel.CreateGraphics()
         DWMFrame = New SolidBrush(Color.Black)
         IsVistaSystem = IsVistaSys()
-
-        'Check to see if first run
-        Dim FirstRunVal As Boolean
-
-        FirstRunVal = My.Settings.displayed_firstrun
 
         'Set Position to our last known one
         Location = My.Settings.target_position
@@ -220,11 +214,8 @@ Public Class TARGET
             'Fast-picking a file
         ElseIf My.Computer.FileSystem.FileExists(InputtedCMDIMGPTH) Then
 
-            'Check extension as available
-            Dim AvailableExtension As Boolean = IsAvailableExtension(InputtedCMDIMGPTH)
-
             'Available extension exists
-            If AvailableExtension = True Then
+            If IsAvailableExtension(InputtedCMDIMGPTH) Then
 
                 'Process it
                 IMG_PROCESSING.Create_Folder_JPG(InputtedCMDIMGPTH)
